@@ -3,10 +3,6 @@ Imports Sonnensytem
 ''' <summary>The Neues list: adding, saving, loading and deleting rows.</summary>
 Public Class NeuesTests
 
-    Private Shared Function Zeilen(seite As Neues) As String()
-        Return seite.ListView1.Items.Cast(Of ListViewItem)().Select(Function(z) String.Join("|", z.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray()
-    End Function
-
     Private Shared Sub Fuege(seite As Neues, ParamArray werte() As String)
         Dim felder = {seite.TextBox29, seite.TextBox30, seite.TextBox31, seite.TextBox32, seite.TextBox33, seite.TextBox34}
         For i = 0 To 5
@@ -19,7 +15,7 @@ Public Class NeuesTests
     Sub HinzufuegenNimmtSiebenFelderUndLeertDieEingaben()
         Dim seite = Zeige(Of Neues)()
         Fuege(seite, "a", "b", "c", "d", "e", "f")
-        Assert.Equal({"Neues|a|b|c|d|e|f"}, Zeilen(seite))
+        Assert.Equal({"Neues|a|b|c|d|e|f"}, Zeilen(seite.ListView1))
         Assert.True({seite.TextBox29, seite.TextBox30, seite.TextBox31, seite.TextBox32, seite.TextBox33, seite.TextBox34}.All(Function(t) t.Text = ""))
         Assert.Equal("Neues", seite.TextBox7.Text)
         SchliesseAlle()
@@ -42,7 +38,7 @@ Public Class NeuesTests
         Fuege(seite, "a", "b", "c", "d", "e", "f")
         Dim pfad = TempDatei(".dat", "x\1\2\3\4\5\6" & vbLf & "y\1\2\3\4\5\6\7" & vbLf)
         MitDialog(Sub() Feld(Of Button)(seite, "Button5").PerformClick(), Datei(pfad))
-        Assert.Equal({"Neues|a|b|c|d|e|f", "x|1|2|3|4|5|6", "y|1|2|3|4|5|6\7"}, Zeilen(seite))
+        Assert.Equal({"Neues|a|b|c|d|e|f", "x|1|2|3|4|5|6", "y|1|2|3|4|5|6\7"}, Zeilen(seite.ListView1))
         Assert.Equal("y - 1 - 2 - 3 - 4 - 5 _ 6\7", seite.Label24.Text)
         SchliesseAlle()
     End Sub
@@ -54,7 +50,7 @@ Public Class NeuesTests
         Dim meldung As New List(Of String)
         MitDialog(Sub() Feld(Of Button)(seite, "Button5").PerformClick(), Datei(pfad), Bestaetige(meldung))
         Assert.NotEmpty(meldung.Single())
-        Assert.Equal({"x|1|2|3|4|5|6"}, Zeilen(seite))
+        Assert.Equal({"x|1|2|3|4|5|6"}, Zeilen(seite.ListView1))
         SchliesseAlle()
     End Sub
 
@@ -67,7 +63,7 @@ Public Class NeuesTests
         seite.ListView1.Items(0).Selected = True
         seite.ListView1.Items(2).Selected = True
         DrueckeEntf(seite.ListView1)
-        Assert.Equal({"Neues|b|||||"}, Zeilen(seite))
+        Assert.Equal({"Neues|b|||||"}, Zeilen(seite.ListView1))
         SchliesseAlle()
     End Sub
 End Class

@@ -3,10 +3,6 @@ Imports Sonnensytem
 ''' <summary>The Textanzeige list and its printing, on the CUPS PDF printer that stands in for a real one.</summary>
 Public Class TextanzeigeTests
 
-    Private Shared Function Zeilen(seite As Textanzeige) As String()
-        Return seite.ListView1.Items.Cast(Of ListViewItem)().Select(Function(z) String.Join("|", z.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray()
-    End Function
-
     Private Shared Function Laden(seite As Textanzeige) As Button
         Return Feld(Of Button)(seite, "Button5")
     End Function
@@ -43,7 +39,7 @@ Public Class TextanzeigeTests
         Dim seite = Zeige(Of Textanzeige)()
         seite.TextBox29.Text = "a"
         seite.Button6.PerformClick()
-        Assert.Equal({"Textdatei.txt|a|Eingabe 2|Eingabe 3|Eingabe 4|Eingabe 5|Eingabe 6"}, Zeilen(seite))
+        Assert.Equal({"Textdatei.txt|a|Eingabe 2|Eingabe 3|Eingabe 4|Eingabe 5|Eingabe 6"}, Zeilen(seite.ListView1))
         SchliesseAlle()
     End Sub
 
@@ -62,10 +58,10 @@ Public Class TextanzeigeTests
         Dim seite = Zeige(Of Textanzeige)()
         Dim pfad = TempDatei(".txt", "x\1\2\3\4\5\6" & vbLf & "y\1\2\3\4\5\6\7" & vbLf)
         MitDialog(Sub() Laden(seite).PerformClick(), Datei(pfad))
-        Assert.Empty(Zeilen(seite))
+        Assert.Empty(Zeilen(seite.ListView1))
         seite.Button3.PerformClick()
         MitDialog(Sub() Laden(seite).PerformClick(), Datei(pfad))
-        Assert.Equal({"x|1|2|3|4|5|6", "y|1|2|3|4|5|6\7"}, Zeilen(seite))
+        Assert.Equal({"x|1|2|3|4|5|6", "y|1|2|3|4|5|6\7"}, Zeilen(seite.ListView1))
         SchliesseAlle()
     End Sub
 
@@ -79,7 +75,7 @@ Public Class TextanzeigeTests
         seite.ListView1.Items(1).Selected = True
         seite.ListView1.Items(2).Selected = True
         DrueckeEntf(seite.ListView1)
-        Assert.Equal({"a"}, Zeilen(seite).Select(Function(z) z.Split("|"c)(1)))
+        Assert.Equal({"a"}, Zeilen(seite.ListView1).Select(Function(z) z.Split("|"c)(1)))
         SchliesseAlle()
     End Sub
 

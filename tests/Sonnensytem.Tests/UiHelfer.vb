@@ -49,16 +49,24 @@ Friend Module UiHelfer
     ''' <summary>Runs aktion; the modal dialogs that it opens go, in turn, to antworten.</summary>
     Sub MitDialog(aktion As Action, ParamArray antworten() As Action(Of Form))
         Dim beantwortet As New List(Of Form)
+        Dim fehler As Exception = Nothing
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick, Sub()
                                Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not beantwortet.Contains(f))
                                If d Is Nothing OrElse beantwortet.Count = antworten.Length Then Return
                                beantwortet.Add(d)
-                               antworten(beantwortet.Count - 1)(d)
+                               Try
+                                   antworten(beantwortet.Count - 1)(d)
+                               Catch ex As Exception
+                                   ' An unexpected dialog is closed, so the test fails instead of waiting in it.
+                                   If fehler Is Nothing Then fehler = ex
+                                   d.Close()
+                               End Try
                            End Sub
         t.Start()
         aktion()
         t.Dispose()
+        If fehler IsNot Nothing Then Throw New Xunit.Sdk.XunitException("Dialog: " & fehler.Message)
     End Sub
 
     Sub Xdotool(args As String)
@@ -92,6 +100,11 @@ Friend Module UiHelfer
         Xdotool("key Delete")
         Warte(Function() liste.SelectedItems.Count = 0, 10)
     End Sub
+
+    ''' <summary>The list's rows, fields joined by "|".</summary>
+    Function Zeilen(liste As ListView) As String()
+        Return liste.Items.Cast(Of ListViewItem)().Select(Function(z) String.Join("|", z.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray()
+    End Function
 
     Function TempDatei(endung As String, Optional inhalt As String = Nothing) As String
         Dim pfad = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & endung)
