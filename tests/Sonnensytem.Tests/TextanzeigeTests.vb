@@ -16,9 +16,8 @@ Public Class TextanzeigeTests
         Dim pdf As String = Nothing
         Assert.True(Warte(Function()
                               pdf = IO.Directory.GetFiles(ordner, "*.pdf").Except(vorher).FirstOrDefault()
-                              Return pdf IsNot Nothing AndAlso New IO.FileInfo(pdf).Length > 0
+                              Return pdf IsNot Nothing AndAlso Ausgabe("pdfinfo", pdf).Contains("Pages:")
                           End Function, 60), "kein PDF gedruckt")
-        Threading.Thread.Sleep(1000)
         Return pdf
     End Function
 
