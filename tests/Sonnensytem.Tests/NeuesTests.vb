@@ -3,10 +3,13 @@ Imports Sonnensytem
 ''' <summary>The Neues list: adding, saving, loading and deleting rows.</summary>
 Public Class NeuesTests
 
+    Private Shared Function Eingaben(seite As Neues) As TextBox()
+        Return {seite.TextBox29, seite.TextBox30, seite.TextBox31, seite.TextBox32, seite.TextBox33, seite.TextBox34}
+    End Function
+
     Private Shared Sub Fuege(seite As Neues, ParamArray werte() As String)
-        Dim felder = {seite.TextBox29, seite.TextBox30, seite.TextBox31, seite.TextBox32, seite.TextBox33, seite.TextBox34}
         For i = 0 To 5
-            felder(i).Text = werte(i)
+            Eingaben(seite)(i).Text = werte(i)
         Next
         seite.Button6.PerformClick()
     End Sub
@@ -16,7 +19,7 @@ Public Class NeuesTests
         Dim seite = Zeige(Of Neues)()
         Fuege(seite, "a", "b", "c", "d", "e", "f")
         Assert.Equal({"Neues|a|b|c|d|e|f"}, Zeilen(seite.ListView1))
-        Assert.True({seite.TextBox29, seite.TextBox30, seite.TextBox31, seite.TextBox32, seite.TextBox33, seite.TextBox34}.All(Function(t) t.Text = ""))
+        Assert.True(Eingaben(seite).All(Function(t) t.Text = ""))
         Assert.Equal("Neues", seite.TextBox7.Text)
         SchliesseAlle()
     End Sub

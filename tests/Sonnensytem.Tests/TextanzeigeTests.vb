@@ -21,12 +21,6 @@ Public Class TextanzeigeTests
         Return pdf
     End Function
 
-    Private Shared Function Ausgabe(programm As String, argumente As String) As String
-        Using p = Process.Start(New ProcessStartInfo(programm, argumente) With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Return p.StandardOutput.ReadToEnd()
-        End Using
-    End Function
-
     Private Shared Function Druckdatei(seite As Textanzeige, zeilen As Integer) As String
         Dim text = String.Join(vbLf, Enumerable.Range(1, zeilen).Select(Function(i) "Zeile " & i))
         MitDialog(Sub() seite.btnÖffnen.PerformClick(), Datei(TempDatei(".txt", text)))

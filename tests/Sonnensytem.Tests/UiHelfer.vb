@@ -69,10 +69,17 @@ Friend Module UiHelfer
         If fehler IsNot Nothing Then Throw New Xunit.Sdk.XunitException("Dialog: " & fehler.Message)
     End Sub
 
-    Sub Xdotool(args As String)
-        Using p = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False})
+    ''' <summary>Runs a program to its end and returns what it printed.</summary>
+    Function Ausgabe(programm As String, argumente As String) As String
+        Using p = Process.Start(New ProcessStartInfo(programm, argumente) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
+            Return text
         End Using
+    End Function
+
+    Sub Xdotool(args As String)
+        Ausgabe("xdotool", args)
     End Sub
 
     ''' <summary>Types a path into a file dialog and confirms it.</summary>
