@@ -86,20 +86,21 @@ Public Class Neues
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                     ' FileMode.Create overwrites an existing file of the same name.
                     Dim Stream As New IO.FileStream(.FileName, IO.FileMode.Create, IO.FileAccess.Write)
-                    Dim Writer As New IO.StreamWriter(Stream)
-                    Dim i, j As Integer
-                    For i = 0 To ListView1.Items.Count - 1
-                        For j = 0 To ListView1.Items.Item(i).SubItems.Count - 1
-                            Dim Trennzeichen As String = String.Empty
-                            ' This puts a backslash between fields but none before the first, so a
-                            ' seven-column row gets six, which is what the loader splits on.
-                            If j > 0 Then Trennzeichen = "\"
-                            Writer.Write(Trennzeichen & ListView1.Items(i).SubItems(j).Text)
+                    Using Writer As New IO.StreamWriter(Stream)
+                        Dim i, j As Integer
+                        For i = 0 To ListView1.Items.Count - 1
+                            For j = 0 To ListView1.Items.Item(i).SubItems.Count - 1
+                                Dim Trennzeichen As String = String.Empty
+                                ' This puts a backslash between fields but none before the first, so a
+                                ' seven-column row gets six, which is what the loader splits on.
+                                If j > 0 Then Trennzeichen = "\"
+                                Writer.Write(Trennzeichen & ListView1.Items(i).SubItems(j).Text)
+                            Next
+                            Writer.WriteLine()
                         Next
-                        Writer.WriteLine()
-                    Next
-                    Writer.Flush()
-                    Writer.Close()
+                        Writer.Flush()
+                        Writer.Close()
+                    End Using
                 End If
             End With
         Catch ex As Exception
@@ -119,67 +120,68 @@ Public Class Neues
                 .RestoreDirectory = True
                 If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim Stream As New IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                Dim Reader As New IO.StreamReader(Stream)
-                Dim Zeile As String = Reader.ReadLine()
-                Dim Begin As Integer = 0
-                ' In Visual Basic an empty string equals Nothing, so the first empty line ends the
-                ' load just like the end of the file does.
-                Do Until Zeile = Nothing
-                    Dim index As Integer
-                    Dim element1 As String
-                    Dim element2 As String
-                    Dim element3 As String
-                    Dim element4 As String
-                    Dim element5 As String
-                    Dim element6 As String
-                    Dim element7 As String
+                Using Reader As New IO.StreamReader(Stream)
+                    Dim Zeile As String = Reader.ReadLine()
+                    Dim Begin As Integer = 0
+                    ' In Visual Basic an empty string equals Nothing, so the first empty line ends the
+                    ' load just like the end of the file does.
+                    Do Until Zeile = Nothing
+                        Dim index As Integer
+                        Dim element1 As String
+                        Dim element2 As String
+                        Dim element3 As String
+                        Dim element4 As String
+                        Dim element5 As String
+                        Dim element6 As String
+                        Dim element7 As String
 
 
-                    ' Trennzeichen suchen (1) 
-                    index = Zeile.IndexOf("\", Begin)
-                    ' Begin is always 0 here because it is reset after each line, so index is both
-                    ' the end of the first field and its length.
-                    element1 = Zeile.Substring(Begin, index)
-                    ' Trennzeichen suchen (2) 
-                    Begin = index + 1
-                    ' A line with fewer than six backslashes makes IndexOf return -1 and Substring
-                    ' throw. The message is then shown, and rows read before that line stay in the
-                    ' table.
-                    index = Zeile.IndexOf("\", Begin)
-                    element2 = Zeile.Substring(Begin, index - Begin)
-                    ' Trennzeichen suchen (3) 
-                    Begin = index + 1
-                    index = Zeile.IndexOf("\", Begin)
-                    element3 = Zeile.Substring(Begin, index - Begin)
-                    ' Trennzeichen suchen (4) 
-                    Begin = index + 1
-                    index = Zeile.IndexOf("\", Begin)
-                    element4 = Zeile.Substring(Begin, index - Begin)
-                    ' Trennzeichen suchen (5) 
-                    Begin = index + 1
-                    index = Zeile.IndexOf("\", Begin)
-                    element5 = Zeile.Substring(Begin, index - Begin)
-                    ' Trennzeichen suchen (6) 
-                    Begin = index + 1
-                    index = Zeile.IndexOf("\", Begin)
-                    element6 = Zeile.Substring(Begin, index - Begin)
-                    Begin = index + 1
-                    ' The seventh field takes the rest of the line, so any later backslashes stay
-                    ' inside it.
-                    element7 = Zeile.Substring(Begin)
+                        ' Trennzeichen suchen (1) 
+                        index = Zeile.IndexOf("\", Begin)
+                        ' Begin is always 0 here because it is reset after each line, so index is both
+                        ' the end of the first field and its length.
+                        element1 = Zeile.Substring(Begin, index)
+                        ' Trennzeichen suchen (2) 
+                        Begin = index + 1
+                        ' A line with fewer than six backslashes makes IndexOf return -1 and Substring
+                        ' throw. The message is then shown, and rows read before that line stay in the
+                        ' table.
+                        index = Zeile.IndexOf("\", Begin)
+                        element2 = Zeile.Substring(Begin, index - Begin)
+                        ' Trennzeichen suchen (3) 
+                        Begin = index + 1
+                        index = Zeile.IndexOf("\", Begin)
+                        element3 = Zeile.Substring(Begin, index - Begin)
+                        ' Trennzeichen suchen (4) 
+                        Begin = index + 1
+                        index = Zeile.IndexOf("\", Begin)
+                        element4 = Zeile.Substring(Begin, index - Begin)
+                        ' Trennzeichen suchen (5) 
+                        Begin = index + 1
+                        index = Zeile.IndexOf("\", Begin)
+                        element5 = Zeile.Substring(Begin, index - Begin)
+                        ' Trennzeichen suchen (6) 
+                        Begin = index + 1
+                        index = Zeile.IndexOf("\", Begin)
+                        element6 = Zeile.Substring(Begin, index - Begin)
+                        Begin = index + 1
+                        ' The seventh field takes the rest of the line, so any later backslashes stay
+                        ' inside it.
+                        element7 = Zeile.Substring(Begin)
 
-                    ' Werte in Listenzeile einfügen 
-                    Dim NewRow As New ListViewItem(New String() {element1, element2, element3, element4, element5, element6, element7})
-                    Label24.Text = element1 + " - " + element2 + " - " + element3 + " - " + element4 + " - " + element5 + " - " + element6 + " _ " + element7
-                    ' Loaded rows are added after the rows already in the table, because nothing
-                    ' is cleared first.
-                    ListView1.Items.Add(NewRow)
-                    ' Reset the start so the first-field Substring above gets the right length on
-                    ' the next line.
-                    Begin = 0
-                    Zeile = Reader.ReadLine()
-                Loop
-                Reader.Close()
+                        ' Werte in Listenzeile einfügen 
+                        Dim NewRow As New ListViewItem(New String() {element1, element2, element3, element4, element5, element6, element7})
+                        Label24.Text = element1 + " - " + element2 + " - " + element3 + " - " + element4 + " - " + element5 + " - " + element6 + " _ " + element7
+                        ' Loaded rows are added after the rows already in the table, because nothing
+                        ' is cleared first.
+                        ListView1.Items.Add(NewRow)
+                        ' Reset the start so the first-field Substring above gets the right length on
+                        ' the next line.
+                        Begin = 0
+                        Zeile = Reader.ReadLine()
+                    Loop
+                    Reader.Close()
+                End Using
                 End If
             End With
         Catch ex As Exception

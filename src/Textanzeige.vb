@@ -68,20 +68,21 @@ Public Class Textanzeige
                 If .ShowDialog() = DialogResult.OK Then 'Schreibstream anlegen mit OK
                     ' FileMode.Create replaces an existing file of that name.
                     Dim fs As New FileStream(.FileName, FileMode.Create, FileAccess.Write)
-                    Dim sw As New StreamWriter(fs) 'Daten in Datei schreiben Zeilenweise
-                    For i As Integer = 0 To ListView1.Items.Count - 1 'Durchlauf Zeilen von Listview
-                        For j As Integer = 0 To ListView1.Items(i).SubItems.Count - 1 'Durchlauf Zellen
-                            Dim Trennzeichen As String = String.Empty
-                            ' A row "a","b","c" is written as "a\b\c"; a field holding a backslash
-                            ' or a line break will not read back as the same row.
-                            If j > 0 Then Trennzeichen = "\" 'Separator beim z.B. erstenmal ""
-                            'Schrift speichern
-                            sw.Write(Trennzeichen & ListView1.Items(i).SubItems(j).Text) 'Zellinhalt nach denTrennzeichen, wenn "" nichts es wird \ gesetzt 
-                        Next 'zum nächsten zLauf
-                        sw.WriteLine() 'Zeileninhalt
-                    Next 'nächste Zeile
-                    sw.Flush() 'Puffer leeren
-                    sw.Close() 'schließen
+                    Using sw As New StreamWriter(fs) 'Daten in Datei schreiben Zeilenweise
+                        For i As Integer = 0 To ListView1.Items.Count - 1 'Durchlauf Zeilen von Listview
+                            For j As Integer = 0 To ListView1.Items(i).SubItems.Count - 1 'Durchlauf Zellen
+                                Dim Trennzeichen As String = String.Empty
+                                ' A row "a","b","c" is written as "a\b\c"; a field holding a backslash
+                                ' or a line break will not read back as the same row.
+                                If j > 0 Then Trennzeichen = "\" 'Separator beim z.B. erstenmal ""
+                                'Schrift speichern
+                                sw.Write(Trennzeichen & ListView1.Items(i).SubItems(j).Text) 'Zellinhalt nach denTrennzeichen, wenn "" nichts es wird \ gesetzt 
+                            Next 'zum nächsten zLauf
+                            sw.WriteLine() 'Zeileninhalt
+                        Next 'nächste Zeile
+                        sw.Flush() 'Puffer leeren
+                        sw.Close() 'schließen
+                    End Using
                 End If
             End With
         Catch Exc As Exception
@@ -101,48 +102,49 @@ Public Class Textanzeige
                 .RestoreDirectory = True
                 If .ShowDialog() = DialogResult.OK Then 'Lesestream anlegen
                     Dim fs As New FileStream(OpenFileDialog1.FileName, FileMode.Open, FileAccess.Read)
-                    Dim sr As New StreamReader(fs) 'Daten aus Datei lesen
-                    Dim s As String = sr.ReadLine() 'Zeile einlesen
-                    Dim letztePos, pos As Integer
-                    letztePos = 0 'Initialisierung
-                    ' Comparing a String with Nothing treats Nothing as an empty string, so
-                    ' reading stops at end of file and also at the first empty line.
-                    While s <> Nothing 'Zeile zerlegen nach \
-                        pos = s.IndexOf("\", letztePos)
-                        ' On the first field letztePos is 0, so pos serves as the length; e.g.
-                        ' "a\b\c\d\e\f\g" gives pos 1 and the field "a".
-                        Dim Jahreszahl As String = s.Substring(letztePos, pos)
-                        letztePos = pos + 1
-                        pos = s.IndexOf("\", letztePos)
-                        Dim Text As String = s.Substring(letztePos, pos - letztePos)
-                        letztePos = pos + 1
-                        pos = s.IndexOf("\", letztePos)
-                        Dim ganz1 As String = s.Substring(letztePos, pos - letztePos)
-                        letztePos = pos + 1
-                        pos = s.IndexOf("\", letztePos)
-                        Dim ganz2 As String = s.Substring(letztePos, pos - letztePos)
-                        letztePos = pos + 1
-                        pos = s.IndexOf("\", letztePos)
-                        Dim ganz3 As String = s.Substring(letztePos, pos - letztePos)
-                        letztePos = pos + 1
-                        pos = s.IndexOf("\", letztePos)
-                        Dim ganz4 As String = s.Substring(letztePos, pos - letztePos)
-                        letztePos = pos + 1
-                        ' The seventh field runs to the end of the line, so this is the only part
-                        ' without a trailing separator.
-                        Dim Text1 As String = s.Substring(letztePos)
-                        ' weil der Separator vor dem Zieltext ist
-                        Dim füllung() As String = {Jahreszahl, Text, ganz1, ganz2, ganz3, ganz4, Text1}
-                        ' die Textinhalte werden in die einzelnen Spalten eingetragen
-                        Dim listitem As New ListViewItem(füllung) 'in die Listviewsets
+                    Using sr As New StreamReader(fs) 'Daten aus Datei lesen
+                        Dim s As String = sr.ReadLine() 'Zeile einlesen
+                        Dim letztePos, pos As Integer
+                        letztePos = 0 'Initialisierung
+                        ' Comparing a String with Nothing treats Nothing as an empty string, so
+                        ' reading stops at end of file and also at the first empty line.
+                        While s <> Nothing 'Zeile zerlegen nach \
+                            pos = s.IndexOf("\", letztePos)
+                            ' On the first field letztePos is 0, so pos serves as the length; e.g.
+                            ' "a\b\c\d\e\f\g" gives pos 1 and the field "a".
+                            Dim Jahreszahl As String = s.Substring(letztePos, pos)
+                            letztePos = pos + 1
+                            pos = s.IndexOf("\", letztePos)
+                            Dim Text As String = s.Substring(letztePos, pos - letztePos)
+                            letztePos = pos + 1
+                            pos = s.IndexOf("\", letztePos)
+                            Dim ganz1 As String = s.Substring(letztePos, pos - letztePos)
+                            letztePos = pos + 1
+                            pos = s.IndexOf("\", letztePos)
+                            Dim ganz2 As String = s.Substring(letztePos, pos - letztePos)
+                            letztePos = pos + 1
+                            pos = s.IndexOf("\", letztePos)
+                            Dim ganz3 As String = s.Substring(letztePos, pos - letztePos)
+                            letztePos = pos + 1
+                            pos = s.IndexOf("\", letztePos)
+                            Dim ganz4 As String = s.Substring(letztePos, pos - letztePos)
+                            letztePos = pos + 1
+                            ' The seventh field runs to the end of the line, so this is the only part
+                            ' without a trailing separator.
+                            Dim Text1 As String = s.Substring(letztePos)
+                            ' weil der Separator vor dem Zieltext ist
+                            Dim füllung() As String = {Jahreszahl, Text, ganz1, ganz2, ganz3, ganz4, Text1}
+                            ' die Textinhalte werden in die einzelnen Spalten eingetragen
+                            Dim listitem As New ListViewItem(füllung) 'in die Listviewsets
 
-                        ' Loaded rows are appended; rows already in the list stay.
-                        ListView1.Items.Add(listitem) 'in die Listview wird der Vektor in eine Liste gesetzt und hinzugefügt
+                            ' Loaded rows are appended; rows already in the list stay.
+                            ListView1.Items.Add(listitem) 'in die Listview wird der Vektor in eine Liste gesetzt und hinzugefügt
 
-                        letztePos = 0 'zurücksetzen
-                        s = sr.ReadLine()
-                    End While
-                    sr.Close()
+                            letztePos = 0 'zurücksetzen
+                            s = sr.ReadLine()
+                        End While
+                        sr.Close()
+                    End Using
                 End If
             End With
         Catch ex As Exception 'Fehler abfangen beim Öffnen der Datei
@@ -175,15 +177,15 @@ Public Class Textanzeige
     Private Sub btnÖffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnÖffnen.Click
 
         OpenFileDialog1.Filter = "Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*"
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "" Then
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
             Dim textDatei As String
             textDatei = OpenFileDialog1.FileName
             Try
-                Dim fStrm As New FileStream(textDatei, FileMode.Open)
-                ' PlainText keeps the file from being read as RTF.
-                RichTextBox1.LoadFile(fStrm, RichTextBoxStreamType.PlainText)
-                fStrm.Close()
+                Using fStrm As New FileStream(textDatei, FileMode.Open)
+                    ' PlainText keeps the file from being read as RTF.
+                    RichTextBox1.LoadFile(fStrm, RichTextBoxStreamType.PlainText)
+                    fStrm.Close()
+                End Using
                 DruckZeichenfolge = RichTextBox1.Text
                 ' Printing and page setup stay disabled until a file has been loaded once.
                 btnDrucken.Enabled = True

@@ -88,6 +88,10 @@ Public Class TextanzeigeTests
         Assert.Equal(text, seite.RichTextBox1.Text)
         Assert.True(seite.btnDrucken.Enabled)
         Assert.True(seite.btnSetup.Enabled)
+        ' Abbrechen lädt nichts, auch nicht die zuvor gewählte Datei.
+        IO.File.WriteAllText(seite.OpenFileDialog1.FileName, "anders")
+        MitDialog(Sub() seite.btnÖffnen.PerformClick(), Sub(d) Xdotool("key Escape"))
+        Assert.Equal(text, seite.RichTextBox1.Text)
         SchliesseAlle()
     End Sub
 
