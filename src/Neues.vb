@@ -3,7 +3,7 @@ Imports System.IO
 Public Class Neues
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Neues_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         initUI()
     End Sub
 
@@ -193,7 +193,7 @@ Public Class Neues
     ''' <summary>
     ''' KeyPreview is on, so Delete removes the selected rows even while a text box has focus.
     ''' </summary>
-    Private Sub Form3_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Neues_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Delete Then
             Dim i As Integer
             Dim item As ListViewItem

@@ -4,7 +4,7 @@ Imports System.IO
 Public Class Textanzeige
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Textanzeige_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         initUI()
     End Sub
     Public Sub initUI()
@@ -154,7 +154,7 @@ Public Class Textanzeige
     End Sub
 
     ' Entf-Taste: markierte Zeilen in der Listview löschen
-    Private Sub Form3_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub Textanzeige_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview is set on the form, so Delete removes selected rows even while a text box has
         ' focus.
         If e.KeyCode = Keys.Delete Then
