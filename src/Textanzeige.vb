@@ -178,10 +178,8 @@ Public Class Textanzeige
 
         OpenFileDialog1.Filter = "Textdateien (*.txt)|*.txt|Alle Dateien (*.*)|*.*"
         If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
-            Dim textDatei As String
-            textDatei = OpenFileDialog1.FileName
             Try
-                Using fStrm As New FileStream(textDatei, FileMode.Open)
+                Using fStrm As New FileStream(OpenFileDialog1.FileName, FileMode.Open)
                     ' PlainText keeps the file from being read as RTF.
                     RichTextBox1.LoadFile(fStrm, RichTextBoxStreamType.PlainText)
                     fStrm.Close()
@@ -207,8 +205,7 @@ Public Class Textanzeige
             ' at the beginning.
             DruckZeichenfolge = RichTextBox1.Text
             PrintDialog1.Document = PrintDocument1
-            Dim valPrintDialog As DialogResult = PrintDialog1.ShowDialog
-            If valPrintDialog = DialogResult.OK Then
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
                 PrintDocument1.Print()
             End If
         Catch ex As Exception
