@@ -99,7 +99,6 @@ Public Class Neues
                             Writer.WriteLine()
                         Next
                         Writer.Flush()
-                        Writer.Close()
                     End Using
                 End If
             End With
@@ -180,7 +179,6 @@ Public Class Neues
                         Begin = 0
                         Zeile = Reader.ReadLine()
                     Loop
-                    Reader.Close()
                 End Using
                 End If
             End With

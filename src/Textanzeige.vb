@@ -81,7 +81,6 @@ Public Class Textanzeige
                             sw.WriteLine() 'Zeileninhalt
                         Next 'nächste Zeile
                         sw.Flush() 'Puffer leeren
-                        sw.Close() 'schließen
                     End Using
                 End If
             End With
@@ -143,7 +142,6 @@ Public Class Textanzeige
                             letztePos = 0 'zurücksetzen
                             s = sr.ReadLine()
                         End While
-                        sr.Close()
                     End Using
                 End If
             End With
@@ -182,7 +180,6 @@ Public Class Textanzeige
                 Using fStrm As New FileStream(OpenFileDialog1.FileName, FileMode.Open)
                     ' PlainText keeps the file from being read as RTF.
                     RichTextBox1.LoadFile(fStrm, RichTextBoxStreamType.PlainText)
-                    fStrm.Close()
                 End Using
                 DruckZeichenfolge = RichTextBox1.Text
                 ' Printing and page setup stay disabled until a file has been loaded once.
